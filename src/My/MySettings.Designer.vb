@@ -44,4 +44,13 @@ Namespace My
             End Get
         End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings() As Global.VBExample.My.MySettings
+            Get
+                Return Global.VBExample.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
