@@ -1,5 +1,12 @@
 Public Class VBExampleTests
 
+    ' A button clicks only on a shown form.
+    Private Shared Function ShowForm() As Global.VBExample.VBExample
+        Dim form As New Global.VBExample.VBExample()
+        form.Show()
+        Return form
+    End Function
+
     <Fact>
     Public Sub ProgramStartsWithVBExampleAsItsWindowAndEndsWhenItCloses()
         Dim shown As Form = Nothing
@@ -19,5 +26,26 @@ Public Class VBExampleTests
         program.Start()
         Assert.True(program.Join(30000), "the program did not end when its window closed")
         Assert.IsType(Of Global.VBExample.VBExample)(shown)
+    End Sub
+
+    <Fact>
+    Public Sub AreaButtonShowsTheCircleArea()
+        Using form = ShowForm()
+            form.Radius_Text.Text = "2"
+            form.Calculate_Area_Button.PerformClick()
+            Assert.Equal("面积: 12.56637", form.Label2.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SumButtonShowsTenNumbersAndTheirSum()
+        Using form = ShowForm()
+            form.Calculate_Sum_Button.PerformClick()
+            Dim parts = form.Label5.Text.Split("="c)
+            Dim numbers = parts(0).Split("+"c).Select(Function(n) CLng(n)).ToArray()
+            Assert.Equal(10, numbers.Length)
+            Assert.All(numbers, Sub(n) Assert.InRange(n, 1L, 10L))
+            Assert.Equal(numbers.Sum(), CLng(parts(1)))
+        End Using
     End Sub
 End Class
