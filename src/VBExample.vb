@@ -1,10 +1,11 @@
 Public Class VBExample
     Private Declare Function Calculate_Area Lib "Fortran4VB.dll" (ByRef r As Single) As Single
     ''' <summary>
-    ''' ByRef String lets the library rewrite the text buffer, and the result is copied back into
-    ''' the variable. Long is 64-bit here.
+    ''' ByRef String marshalled as LPStr hands the library the address of a pointer to the text's
+    ''' 8-bit buffer; the library rewrites that buffer in place, and the result is copied back
+    ''' into the variable. Long is 64-bit here.
     ''' </summary>
-    Private Declare Sub CONVERT_CASE Lib "Fortran4VB.dll" (ByVal item As Long, ByRef Str As String, ByVal StrLen As Long)
+    Private Declare Sub CONVERT_CASE Lib "Fortran4VB.dll" (ByVal item As Long, <MarshalAs(UnmanagedType.LPStr)> ByRef Str As String, ByVal StrLen As Long)
     Private Declare Function CALCULATE_SUM Lib "Fortran4VB.dll" (ByRef r As Long) As Long
 
     Private Sub Upper_Case_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Upper_Case.Click

@@ -48,4 +48,21 @@ Public Class VBExampleTests
             Assert.Equal(numbers.Sum(), CLng(parts(1)))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub CaseButtonsRewriteTheTextAndLeaveAnEmptyBox()
+        Using form = ShowForm()
+            Dim buttons = {form.Upper_Case, form.Lower_Case, form.Change_Case, form.First_Upper, form.Word_Upper}
+            Dim expected = {"HELLO WORLD. THIS IS VB! OK?", "hello world. this is vb! ok?", "Hello World. This IS vb! OK?",
+                            "Hello world. This is vb! Ok?", "Hello World. This Is Vb! Ok?"}
+            For i = 0 To 4
+                form.Text_Box.Text = "hELLO wORLD. tHIS is VB! ok?"
+                buttons(i).PerformClick()
+                Assert.Equal(expected(i), form.Text_Box.Text)
+                form.Text_Box.Text = ""
+                buttons(i).PerformClick()
+                Assert.Equal("", form.Text_Box.Text)
+            Next
+        End Using
+    End Sub
 End Class
