@@ -1,12 +1,17 @@
 Public Class VBExample
     Private Declare Function Calculate_Area Lib "Fortran4VB.dll" (ByRef r As Single) As Single
     ''' <summary>
-    ''' ByRef String marshalled as LPStr hands the library the address of a pointer to the text's
-    ''' 8-bit buffer; the library rewrites that buffer in place, and the result is copied back
-    ''' into the variable. Long is 64-bit here.
+    ''' The StringBuilder hands the library the text's 8-bit buffer to rewrite, and the Sub below
+    ''' copies the result back into the ByRef variable. Long is 64-bit here.
     ''' </summary>
-    Private Declare Sub CONVERT_CASE Lib "Fortran4VB.dll" (ByVal item As Long, <MarshalAs(UnmanagedType.LPStr)> ByRef Str As String, ByVal StrLen As Long)
+    Private Declare Sub CONVERT_CASE Lib "Fortran4VB.dll" (ByVal item As Long, ByVal Str As System.Text.StringBuilder, ByVal StrLen As Long)
     Private Declare Function CALCULATE_SUM Lib "Fortran4VB.dll" (ByRef r As Long) As Long
+
+    Private Sub CONVERT_CASE(ByVal item As Long, ByRef Str As String, ByVal StrLen As Long)
+        Dim Buffer As New System.Text.StringBuilder(Str)
+        CONVERT_CASE(item, Buffer, StrLen)
+        Str = Buffer.ToString()
+    End Sub
 
     Private Sub Upper_Case_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Upper_Case.Click
         Dim TEXTSTRING As String

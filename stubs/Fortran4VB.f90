@@ -17,17 +17,15 @@ end function
 
 ! Rewrites the caller's text in place over its first n bytes: item 1 upper case, 2 lower case,
 ! 3 each letter's case swapped, 4 sentence case, 5 title case. Only ASCII letters change.
-! str is the address of the pointer to the text.
-subroutine convert_case(item, str, n) bind(C, name='CONVERT_CASE')
+! text is the caller's buffer.
+subroutine convert_case(item, text, n) bind(C, name='CONVERT_CASE')
     use iso_c_binding
     integer(c_int64_t), value :: item, n
-    type(c_ptr), intent(in) :: str
+    character(kind=c_char), intent(inout) :: text(n)
     character(*), parameter :: lowers = 'abcdefghijklmnopqrstuvwxyz', uppers = 'ABCDEFGHIJKLMNOPQRSTUVWXYZ'
-    character(kind=c_char), pointer :: text(:)
     character :: prev
     logical :: sentence, up
     integer(c_int64_t) :: i, k
-    call c_f_pointer(str, text, [n])
     prev = ' '
     sentence = .true.
     do i = 1, n
