@@ -55,6 +55,7 @@ Public Class VBExample
         Dim RandomNumber(9) As Long
         Dim MYSUM As Long
         Dim I As Long
+        Randomize()
         For I = 0 To 9
             ' Rnd lies in [0, 1), so rounding into Long gives 1 to 10. For example, 0.95 gives
             ' 9.55, which is stored as 10.
